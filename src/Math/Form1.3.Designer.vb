@@ -1,0 +1,72 @@
+Namespace Math
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblStatA As System.Windows.Forms.Label
+    Friend WithEvents btnStatB1 As System.Windows.Forms.Button
+    Friend WithEvents btnStatA As System.Windows.Forms.Button
+    Friend WithEvents btnStatA1 As System.Windows.Forms.Button
+    Friend WithEvents btnStatB As System.Windows.Forms.Button
+    Friend WithEvents lblStatOut As System.Windows.Forms.Label
+    Friend WithEvents lblStatStrOut As System.Windows.Forms.Label
+    Friend WithEvents lblStatStep2 As System.Windows.Forms.Label
+    Friend WithEvents lblStatStep1 As System.Windows.Forms.Label
+    Friend WithEvents lblStatStep11 As System.Windows.Forms.Label
+    Friend WithEvents tabGame As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnGameGen As System.Windows.Forms.Button
+    Friend WithEvents lblGameOut As System.Windows.Forms.Label
+    Friend WithEvents txtGameHidden As System.Windows.Forms.TextBox
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkGame100 As System.Windows.Forms.RadioButton
+    Friend WithEvents chkGame1000 As System.Windows.Forms.RadioButton
+    Friend WithEvents lblOutSN As System.Windows.Forms.Label
+    Friend WithEvents lblStrOutSN As System.Windows.Forms.Label
+    Friend WithEvents grpProResults As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtStatN As System.Windows.Forms.TextBox
+    Friend WithEvents lblStatN As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtStatK As System.Windows.Forms.TextBox
+    Friend WithEvents lblStatK As System.Windows.Forms.Label
+    Friend WithEvents lblStatSאtrOutBino As System.Windows.Forms.Label
+    Friend WithEvents lblStatOutBino As System.Windows.Forms.Label
+    Friend WithEvents btnStatCalc As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtStatBerK As System.Windows.Forms.TextBox
+    Friend WithEvents txtStatBerN As System.Windows.Forms.TextBox
+    Friend WithEvents txtStatP As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStatBerK As System.Windows.Forms.Label
+    Friend WithEvents lblStatBerN As System.Windows.Forms.Label
+    Friend WithEvents lblStatP As System.Windows.Forms.Label
+    Friend WithEvents lblStatOutP As System.Windows.Forms.Label
+    Friend WithEvents btnStatBerCalc As System.Windows.Forms.Button
+    Friend WithEvents lblStatStrOutN As System.Windows.Forms.Label
+    Friend WithEvents lblStatStrOutP As System.Windows.Forms.Label
+    Friend WithEvents radEndless As System.Windows.Forms.RadioButton
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblCirRad1 As System.Windows.Forms.Label
+    Friend WithEvents lblCirRad As System.Windows.Forms.Label
+    Friend WithEvents lblCirAlpha As System.Windows.Forms.Label
+    Friend WithEvents txtCirRad1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCirRad As System.Windows.Forms.TextBox
+    Friend WithEvents txtCirAngle As System.Windows.Forms.TextBox
+    Friend WithEvents lblCirStrRing As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblCirStrSector As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblCirStrArc As System.Windows.Forms.Label
+    Friend WithEvents lblCirOutRing As System.Windows.Forms.Label
+    Friend WithEvents lblCirOutSector As System.Windows.Forms.Label
+    Friend WithEvents lblCirOutArc As System.Windows.Forms.Label
+    Friend WithEvents lblCirOutAngle As System.Windows.Forms.Label
+    Friend WithEvents Label2lblCirStrAngle As System.Windows.Forms.Label
+    Friend WithEvents lblCirError As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents grpQuadResults As System.Windows.Forms.GroupBox
+End Class
+End Namespace

@@ -1,0 +1,76 @@
+Namespace Math
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblQuadKodkod As System.Windows.Forms.Label
+    Friend WithEvents lblQuadStrKodkod As System.Windows.Forms.Label
+    Friend WithEvents lblQuadMinMax As System.Windows.Forms.Label
+    Friend WithEvents lblQuadStrMinMax As System.Windows.Forms.Label
+    Friend WithEvents lblQuadTrinom As System.Windows.Forms.Label
+    Friend WithEvents lblQuadStrTrinom As System.Windows.Forms.Label
+    Friend WithEvents tabTriAngle As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTriAlpha As System.Windows.Forms.Label
+    Friend WithEvents lblTriC As System.Windows.Forms.Label
+    Friend WithEvents lblTriB As System.Windows.Forms.Label
+    Friend WithEvents lblTriA As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTriGamma As System.Windows.Forms.Label
+    Friend WithEvents lblTriBeta As System.Windows.Forms.Label
+    Friend WithEvents txtTriGamma As System.Windows.Forms.TextBox
+    Friend WithEvents txtTriBeta As System.Windows.Forms.TextBox
+    Friend WithEvents txtTriAlpha As System.Windows.Forms.TextBox
+    Friend WithEvents txtTriC As System.Windows.Forms.TextBox
+    Friend WithEvents txtTriB As System.Windows.Forms.TextBox
+    Friend WithEvents txtTriA As System.Windows.Forms.TextBox
+    Friend WithEvents lblTriOutGamma As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutBeta As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutAlpha As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutB As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutC As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutA As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutQ As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutP As System.Windows.Forms.Label
+    Friend WithEvents lblTriOutH As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblTriExpHe As System.Windows.Forms.Label
+    Friend WithEvents lblTriExpEn As System.Windows.Forms.Label
+    Friend WithEvents tabLinear As System.Windows.Forms.TabPage
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents btnMatClac As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents radMat3 As System.Windows.Forms.RadioButton
+    Friend WithEvents radMat2 As System.Windows.Forms.RadioButton
+    Friend WithEvents lblMatOut2 As System.Windows.Forms.Label
+    Friend WithEvents lblMatOut1 As System.Windows.Forms.Label
+    Friend WithEvents lblMatOut3 As System.Windows.Forms.Label
+    Friend WithEvents picMatEq3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picMatEq2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnMatDel As System.Windows.Forms.Button
+    Friend WithEvents lblMatEq3 As System.Windows.Forms.Label
+    Friend WithEvents lblMatEq2 As System.Windows.Forms.Label
+    Friend WithEvents lblMatEq1 As System.Windows.Forms.Label
+    Friend WithEvents lblMatExp As System.Windows.Forms.Label
+    Friend WithEvents lblTop As System.Windows.Forms.Label
+    Friend WithEvents tabAbout As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnTriDel As System.Windows.Forms.Button
+    Friend WithEvents btnTriCalc As System.Windows.Forms.Button
+    Friend WithEvents tabUnEquation As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblNull4 As System.Windows.Forms.Label
+    Friend WithEvents lblNull3 As System.Windows.Forms.Label
+    Friend WithEvents lblNull2 As System.Windows.Forms.Label
+    Friend WithEvents lblNull1 As System.Windows.Forms.Label
+    Friend WithEvents txtNull4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNull3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNull2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNull1 As System.Windows.Forms.TextBox
+End Class
+End Namespace

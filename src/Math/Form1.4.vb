@@ -576,8 +576,9 @@ Partial Public Class Form1
 
                 lblCirOutRing.ForeColor = System.Drawing.Color.Black
 
-                ' radBig is not read here; it keeps the value from the last txtCirRad1 change. For
-                ' example, R=3 and r=2 give π(9-4)=15.708.
+                ' R is read here too, so it may be typed before r. For example, R=3 and r=2 give
+                ' π(9-4)=15.708.
+                radBig = CDbl(txtCirRad1.Text)
                 lblCirOutRing.Text = CStr(System.Math.Round(pi * (radBig ^ 2 - radSmall ^ 2), 3))
             Else
 

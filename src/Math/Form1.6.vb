@@ -79,15 +79,15 @@ Partial Public Class Form1
             ' For "smaller than 0" only the "-" intervals are listed, and they go to labels PL6 to
             ' PL10. For "greater than 0" the "+" intervals go to PL1 to PL5.
             If radUnEqSmall.Checked = True Then
-                If UnEqmatrixFinal(0) = "-" Then msg = msg & UnEqMatrix(4) & " < x" & vbNewLine : lblUnEqPL6.Text = "-"
+                If UnEqmatrixFinal(0) = "-" Then msg = msg & UnEqMatrix(4) & " > x" & vbNewLine : lblUnEqPL6.Text = "-"
                 If UnEqmatrixFinal(1) = "-" Then msg = msg & UnEqMatrix(4) & " < x <" & UnEqMatrix(5) & vbNewLine : lblUnEqPL7.Text = "-"
                 If UnEqmatrixFinal(2) = "-" Then msg = msg & UnEqMatrix(5) & " < x <" & UnEqMatrix(6) & vbNewLine : lblUnEqPL8.Text = "-"
-                If UnEqmatrixFinal(3) = "-" Then msg = msg & UnEqMatrix(6) & " > x" & vbNewLine : lblUnEqPL9.Text = "-"
+                If UnEqmatrixFinal(3) = "-" Then msg = msg & UnEqMatrix(6) & " < x" & vbNewLine : lblUnEqPL9.Text = "-"
             ElseIf radUnEqBig.Checked = True Then
-                If UnEqmatrixFinal(0) = "+" Then msg = msg & UnEqMatrix(4) & " < x" & vbNewLine : lblUnEqPL1.Text = "+"
+                If UnEqmatrixFinal(0) = "+" Then msg = msg & UnEqMatrix(4) & " > x" & vbNewLine : lblUnEqPL1.Text = "+"
                 If UnEqmatrixFinal(1) = "+" Then msg = msg & UnEqMatrix(4) & " < x <" & UnEqMatrix(5) & vbNewLine : lblUnEqPL2.Text = "+"
                 If UnEqmatrixFinal(2) = "+" Then msg = msg & UnEqMatrix(5) & " < x <" & UnEqMatrix(6) & vbNewLine : lblUnEqPL3.Text = "+"
-                If UnEqmatrixFinal(3) = "+" Then msg = msg & UnEqMatrix(6) & " > x" & vbNewLine : lblUnEqPL4.Text = "+"
+                If UnEqmatrixFinal(3) = "+" Then msg = msg & UnEqMatrix(6) & " < x" & vbNewLine : lblUnEqPL4.Text = "+"
             End If
             lblUnEqOut.Text = msg
             Label14.Text = UnEqMatrix(4)
@@ -137,17 +137,17 @@ Partial Public Class Form1
 
             Next
             If radUnEqSmall.Checked = True Then
-                If UnEqmatrixFinal(0) = "-" Then msg = msg & UnEqMatrix(5) & " < x" & vbNewLine : lblUnEqPL6.Text = "-"
+                If UnEqmatrixFinal(0) = "-" Then msg = msg & UnEqMatrix(5) & " > x" & vbNewLine : lblUnEqPL6.Text = "-"
                 If UnEqmatrixFinal(1) = "-" Then msg = msg & UnEqMatrix(5) & " < x <" & UnEqMatrix(6) & vbNewLine : lblUnEqPL7.Text = "-"
                 If UnEqmatrixFinal(2) = "-" Then msg = msg & UnEqMatrix(6) & " < x <" & UnEqMatrix(7) & vbNewLine : lblUnEqPL8.Text = "-"
                 If UnEqmatrixFinal(3) = "-" Then msg = msg & UnEqMatrix(7) & " < x <" & UnEqMatrix(8) & vbNewLine : lblUnEqPL9.Text = "-"
-                If UnEqmatrixFinal(4) = "-" Then msg = msg & UnEqMatrix(8) & " > x" & vbNewLine : lblUnEqPL10.Text = "-"
+                If UnEqmatrixFinal(4) = "-" Then msg = msg & UnEqMatrix(8) & " < x" & vbNewLine : lblUnEqPL10.Text = "-"
             ElseIf radUnEqBig.Checked = True Then
-                If UnEqmatrixFinal(0) = "+" Then msg = msg & UnEqMatrix(5) & " < x" & vbNewLine : lblUnEqPL1.Text = "+"
+                If UnEqmatrixFinal(0) = "+" Then msg = msg & UnEqMatrix(5) & " > x" & vbNewLine : lblUnEqPL1.Text = "+"
                 If UnEqmatrixFinal(1) = "+" Then msg = msg & UnEqMatrix(5) & " < x <" & UnEqMatrix(6) & vbNewLine : lblUnEqPL2.Text = "+"
                 If UnEqmatrixFinal(2) = "+" Then msg = msg & UnEqMatrix(6) & " < x <" & UnEqMatrix(7) & vbNewLine : lblUnEqPL3.Text = "+"
                 If UnEqmatrixFinal(3) = "+" Then msg = msg & UnEqMatrix(7) & " < x <" & UnEqMatrix(8) & vbNewLine : lblUnEqPL4.Text = "+"
-                If UnEqmatrixFinal(4) = "+" Then msg = msg & UnEqMatrix(8) & " > x" & vbNewLine : lblUnEqPL5.Text = "+"
+                If UnEqmatrixFinal(4) = "+" Then msg = msg & UnEqMatrix(8) & " < x" & vbNewLine : lblUnEqPL5.Text = "+"
             End If
             lblUnEqOut.Text = msg
             Label14.Text = UnEqMatrix(5)

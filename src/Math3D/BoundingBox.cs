@@ -362,7 +362,7 @@ namespace Math3D
             absq = Math.Abs(q[1]);
             sum = ext1[0]*arv[1,0] + ext1[1]*arv[1,1] + ext1[2]*arv[1,2];
             boundingSum = ext0[1] + sum;
-            if(absq >= boundingSum)
+            if(absq > boundingSum)
             {
 				return false;
             }

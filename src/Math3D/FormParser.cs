@@ -56,8 +56,7 @@ namespace Math3D {
 			formula = numPattern.Replace(formula, "*");
 
 			// Replace all products between two '$'
-			Regex parmPattern = new Regex(@"(\$+.*\$+)", RegexOptions.IgnoreCase);
-			// Greedy match: "$a$+$b$" is taken as one variable, from the first '$' to the last.
+			Regex parmPattern = new Regex(@"(\$+[^\$]*\$+)", RegexOptions.IgnoreCase);
 			Match m = parmPattern.Match(formula);
 			while(m.Success) {
 				string variable = m.Value;
@@ -155,15 +154,16 @@ namespace Math3D {
 		private string SolveFormula( string formula ) 
 		{
 			// Search for <double>x<double> expressions
-			Regex multExp = new Regex(@"([\+-]?\d+\.?\d*)([\/\*])([\+-]?\d+\.?\d*)", RegexOptions.IgnoreCase);
+			// A sign counts only where no number stands before it; otherwise it is a binary + or -.
+			Regex multExp = new Regex(@"((?<![\d\.])[\+-]?\d+\.?\d*)([\/\*])([\+-]?\d+\.?\d*)", RegexOptions.IgnoreCase);
 			Match m = multExp.Match(formula);
 			while(m.Success) {
 				switch (m.Groups[2].Value) {
 					case "*" : {
 						double d = Convert.ToDouble(m.Groups[1].Value, CultureInfo.InvariantCulture) *
 							Convert.ToDouble(m.Groups[3].Value, CultureInfo.InvariantCulture);
-						// Replace changes every copy of the matched text, not just this match.
-						formula = formula.Replace(m.Value, d.ToString(CultureInfo.InvariantCulture));
+						// Only this match is replaced, not other copies of the same text.
+						formula = multExp.Replace(formula, d.ToString(CultureInfo.InvariantCulture), 1);
 						m = multExp.Match(formula);
 						break;
 					}
@@ -171,7 +171,7 @@ namespace Math3D {
 					case "/" : {
 						double d = Convert.ToDouble(m.Groups[1].Value, CultureInfo.InvariantCulture) /
 							Convert.ToDouble(m.Groups[3].Value, CultureInfo.InvariantCulture);
-						formula = formula.Replace(m.Value, d.ToString(CultureInfo.InvariantCulture));
+						formula = multExp.Replace(formula, d.ToString(CultureInfo.InvariantCulture), 1);
 						m = multExp.Match(formula);
 						break;
 					}
@@ -186,7 +186,7 @@ namespace Math3D {
 					case "+" : {
 						double d = Convert.ToDouble(m.Groups[1].Value, CultureInfo.InvariantCulture) +
 							Convert.ToDouble(m.Groups[3].Value, CultureInfo.InvariantCulture);
-						formula = formula.Replace(m.Value, d.ToString(CultureInfo.InvariantCulture));
+						formula = plusExp.Replace(formula, d.ToString(CultureInfo.InvariantCulture), 1);
 						m = plusExp.Match(formula);
 						break;
 					}
@@ -194,7 +194,7 @@ namespace Math3D {
 					case "-" : {
 						double d = Convert.ToDouble(m.Groups[1].Value, CultureInfo.InvariantCulture) -
 							Convert.ToDouble(m.Groups[3].Value, CultureInfo.InvariantCulture);
-						formula = formula.Replace(m.Value, d.ToString(CultureInfo.InvariantCulture));
+						formula = plusExp.Replace(formula, d.ToString(CultureInfo.InvariantCulture), 1);
 						m = plusExp.Match(formula);
 						break;
 					}

@@ -19,9 +19,9 @@ namespace Math3D {
 		/// the given point is inside this polygon. </summary>
 		public bool IsInside(Point3d testPoint) {
 			double angleSum = GetAngleSum(testPoint);
-			// Exact equality with 2*pi; rounding in the acos sum can make a point that is inside
-			// fail this test.
-			if (angleSum == 2 * Math.PI)
+			// Compared with a small tolerance, since rounding in the acos sum rarely gives 2*pi
+			// exactly for a point that is inside.
+			if (Math.Abs(angleSum - 2 * Math.PI) < 1e-6)
 				return true;
 			else
 				return false;
@@ -257,9 +257,8 @@ namespace Math3D {
 				// find cross product for each edge and see if it is positive or negative
 				Vector3 v1 = new Vector3(points[i]);
 				Vector3 v2 = new Vector3(points[j]);
-				// Length2 is never negative, so count only drops when the cross product is zero,
-				// for example an edge collinear with the origin.
-				double crossLength = v2.crossProduct(v1).Length2;
+				// The sign of the cross product's z tells which way the edge turns about the origin.
+				double crossLength = v2.crossProduct(v1).Z;
 				if (crossLength > 0) count++;
 				else count--;
 			}

@@ -117,8 +117,7 @@ namespace Math3D
 
 			if(coplanar) 
 			{
-				if(CoplanarTriTri(N1, v0, v1, v2, u0, u1, u2))
-					return true;
+				return CoplanarTriTri(N1, v0, v1, v2, u0, u1, u2);
 			}
 
 			coplanar = NewComputeIntervals(up0, up1, up2, du0, du1, du2, du0du1, du0du2, ref d, ref e, ref f,
@@ -127,8 +126,7 @@ namespace Math3D
 			if(coplanar)
 			{
 				// The coplanar test always takes the first triangle's normal, on both passes.
-				if(CoplanarTriTri(N1, v0, v1, v2, u0, u1, u2))
-					return true;
+				return CoplanarTriTri(N1, v0, v1, v2, u0, u1, u2);
 			}
 
 			// Each interval end is a fraction; both ends are scaled by the shared denominators so

@@ -28,7 +28,7 @@ namespace Math3D
                 Point3d ear = null;
                 foreach (Point3d vertex in left)
                 {
-                    if (IsEar(rest, vertex, left))
+                    if (IsEar(rest, vertex))
                     {
                         ear = vertex;
                         break;
@@ -48,14 +48,14 @@ namespace Math3D
         /// <summary>
         /// A convex vertex whose triangle with its neighbours holds no other point, edges included.
         /// </summary>
-        private bool IsEar(Polygon rest, Point3d vertex, List<Point3d> left)
+        private bool IsEar(Polygon rest, Point3d vertex)
         {
             if (rest.GetVertexType(vertex) != PolygonType.Convex)
                 return false;
 
             Point3d prev = rest.GetPreviousPoint(vertex);
             Point3d next = rest.GetNextPoint(vertex);
-            foreach (Point3d pt in left)
+            foreach (Point3d pt in rest.GetPoints())
             {
                 if (pt == prev || pt == vertex || pt == next)
                     continue;

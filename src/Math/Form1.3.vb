@@ -44,18 +44,10 @@ Partial Public Class Form1
         ' This is an exact Double comparison. Only a discriminant that computes to exactly zero
         ' counts as a double root.
         If des = 0 Then
-            If a < 0 Then
-                If ergebnis1 < 0 Then
-                    lblQuadTrinom.Text = "(x " & b / 2 & ")²"
-                Else
-                    lblQuadTrinom.Text = "(x+ " & b / 2 & ")²"
-                End If
-            ElseIf a > 0 Then
-                If ergebnis1 < 0 Then
-                    lblQuadTrinom.Text = "(x+ " & b / 2 & ")²"
-                Else
-                    lblQuadTrinom.Text = "(x " & b / 2 & ")²"
-                End If
+            If ergebnis1 < 0 Then
+                lblQuadTrinom.Text = a & " (x+ " & -ergebnis1 & ")²"
+            Else
+                lblQuadTrinom.Text = a & " (x " & -ergebnis1 & ")²"
             End If
         ElseIf des < 0 Then
             MsgBox("אין אפסים")
@@ -65,13 +57,13 @@ Partial Public Class Form1
             If ergebnis1 > 0 Then
                 If ergebnis2 > 0 Then
                     lblQuadTrinom.Text = a & " (x " & -ergebnis1 & ")(x " & -ergebnis2 & ") = 0"
-                ElseIf ergebnis2 < 0 Then
+                Else
                     lblQuadTrinom.Text = a & " (x " & -ergebnis1 & ")(x + " & -ergebnis2 & ") = 0"
                 End If
-            ElseIf ergebnis1 < 0 Then
+            Else
                 If ergebnis2 > 0 Then
                     lblQuadTrinom.Text = a & " (x + " & -ergebnis1 & ")(x " & -ergebnis2 & ") = 0"
-                ElseIf ergebnis2 < 0 Then
+                Else
                     lblQuadTrinom.Text = a & " (x + " & -ergebnis1 & ")(x + " & -ergebnis2 & ") = 0"
                 End If
             End If

@@ -191,6 +191,15 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub btnMatDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMatDel.Click
+        lblMatOut1.Text = ""
+        lblMatOut2.Text = ""
+        lblMatOut3.Text = ""
+        lblMatEq1.Text = ""
+        lblMatEq2.Text = ""
+        lblMatEq3.Text = ""
+    End Sub
+
 #End Region
 
 #Region "Other Events"

@@ -44,7 +44,16 @@ Public Class MathFormTests
         Assert.Equal("מקסימום", form.lblQuadMinMax.Text)
         Assert.Equal("", String.Concat(Texts(form.lblQuad2, form.lblQuad4, form.lblQuad6)))
         Quadratic("1", "-2", "1")
-        Assert.Equal("(x -1)²", form.lblQuadTrinom.Text)
+        Assert.Equal("1 (x -1)²", form.lblQuadTrinom.Text)
+    End Sub
+
+    <Fact>
+    Public Sub QuadraticFactorsADoubleRootWithItsAAndARootOfZero()
+        For Each example In {({"2", "4", "2"}, "2 (x+ 1)²"), ({"-1", "4", "-4"}, "-1 (x -2)²"),
+                             ({"1", "-2", "0"}, "1 (x -2)(x + 0) = 0"), ({"1", "2", "0"}, "1 (x + 0)(x + 2) = 0")}
+            Quadratic(example.Item1(0), example.Item1(1), example.Item1(2))
+            Assert.Equal(example.Item2, form.lblQuadTrinom.Text)
+        Next
     End Sub
 
     <Fact>
@@ -61,6 +70,9 @@ Public Class MathFormTests
         Assert.StartsWith("הכנס שוב את מקדם המשתנה ה-1", prompts(4))
         Assert.Equal({"x= 2", "y= 1"}, Texts(form.lblMatOut1, form.lblMatOut2))
         Assert.Equal({"1x + 1y = 3", "1x + -1y = 1"}, Texts(form.lblMatEq1, form.lblMatEq2))
+
+        Click(form.btnMatDel)
+        Assert.Equal("", String.Concat(Texts(form.lblMatOut1, form.lblMatOut2, form.lblMatOut3, form.lblMatEq1, form.lblMatEq2, form.lblMatEq3)))
     End Sub
 
     <Fact>

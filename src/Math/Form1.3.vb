@@ -20,12 +20,12 @@ Partial Public Class Form1
         lblQuad6.Text = ""
         lblQuad2.Text = ""
         ' a must be nonzero because the roots and the vertex both divide by 2 * a.
-        If txtA.Text = "" Or txtB.Text = "" Or txtC.Text = "" Or txtA.Text = "0" Then
+        If IsNumeric(txtA.Text) = False Or IsNumeric(txtB.Text) = False Or IsNumeric(txtC.Text) = False OrElse CDbl(txtA.Text) = 0 Then
             MsgBox("הערך לא חוקי")
             Exit Sub
         End If
-        ' This implicit String-to-Double conversion uses the current culture's number format. Text
-        ' that is not a number throws InvalidCastException.
+        ' This implicit String-to-Double conversion uses the current culture's number format, as
+        ' IsNumeric above does.
         a = txtA.Text
         b = txtB.Text
         c = txtC.Text
@@ -134,7 +134,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnCalcCircle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
             MsgBox("אנא בדוק את הנתונים שלך והכנס מספר חוקי")
             Exit Sub
         End If
@@ -142,8 +142,7 @@ Partial Public Class Form1
             MsgBox("Please check your input")
             Exit Sub
         End If
-        ' This uses the same culture-dependent conversion as the quadratic inputs. Non-numeric
-        ' text throws.
+        ' This uses the same culture-dependent conversion as the quadratic inputs.
         var = txtVar.Text
         If radRadius.Checked = True Then
             rad = var

@@ -7,6 +7,13 @@ Partial Public Class Form1
 
     Private Sub btnCalcProg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcProg.Click
 
+        For Each box In {txtA1, txtDQ, txtN, txtAN}
+            If box.Text <> "" And IsNumeric(box.Text) = False Then
+                MsgBox("אנא הכנס ערכים חוקיים")
+                Exit Sub
+            End If
+        Next
+
         counter = 0
 
         If txtA1.Text <> "" Then
@@ -119,8 +126,9 @@ Partial Public Class Form1
                         a1 = CDbl(txtA1.Text)
                         n = CDbl(txtN.Text)
                         ' This is the (n-1)th root of AN/a1. For example, 48/3=16 and 16^(1/4)=2.
-                        ' A negative ratio gives NaN.
-                        q = (AN / a1) ^ (1 / (n - 1))
+                        ' A negative AN/a1 has a real root only for an odd root order, for
+                        ' example -24/3=-8 and -(8^(1/3))=-2; for an even one it gives NaN.
+                        If AN / a1 < 0 And (n - 1) Mod 2 = 1 Then q = -((-AN / a1) ^ (1 / (n - 1))) Else q = (AN / a1) ^ (1 / (n - 1))
 
                     End If
 
@@ -151,7 +159,8 @@ Partial Public Class Form1
 
                 'SN**
 
-                SN = a1 * (q ^ n - 1) / (q - 1)
+                ' A ratio of 1 repeats a1 n times.
+                If q = 1 Then SN = n * a1 Else SN = a1 * (q ^ n - 1) / (q - 1)
 
             ElseIf radEndless.Checked = True Then
 
@@ -179,7 +188,7 @@ Partial Public Class Form1
                             AN = CDbl(txtAN.Text)
                             a1 = CDbl(txtA1.Text)
                             n = CDbl(txtN.Text)
-                            q = (AN / a1) ^ (1 / (n - 1))
+                            If AN / a1 < 0 And (n - 1) Mod 2 = 1 Then q = -((-AN / a1) ^ (1 / (n - 1))) Else q = (AN / a1) ^ (1 / (n - 1))
 
                         End If
 
@@ -275,10 +284,10 @@ Partial Public Class Form1
 
     Private Sub btnStatB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStatB1.Click
 
-        If txtStat01.Text <> "" And txtStatB1.Text <> "" Then
+        If IsNumeric(txtStat01.Text) And IsNumeric(txtStatB1.Text) Then
 
-            ' The probabilities along a branch are multiplied. CDbl throws on non-numeric text;
-            ' only empty text is checked.
+            ' The probabilities along a branch are multiplied. Empty or non-numeric text gets the
+            ' message below.
             lblStatOut.Text = CStr(CDbl(txtStat01.Text) * CDbl(txtStatB1.Text))
 
         Else
@@ -292,7 +301,7 @@ Partial Public Class Form1
 
     Private Sub btnStatB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStatB.Click
 
-        If txtStat01.Text <> "" And txtStatB.Text <> "" Then
+        If IsNumeric(txtStat01.Text) And IsNumeric(txtStatB.Text) Then
 
             lblStatOut.Text = CStr(CDbl(txtStat01.Text) * CDbl(txtStatB.Text))
 
@@ -307,7 +316,7 @@ Partial Public Class Form1
 
     Private Sub btnStatA1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStatA1.Click
 
-        If txtStat00.Text <> "" And txtStatA1.Text <> "" Then
+        If IsNumeric(txtStat00.Text) And IsNumeric(txtStatA1.Text) Then
 
             lblStatOut.Text = CStr(CDbl(txtStat00.Text) * CDbl(txtStatA1.Text))
 
@@ -322,7 +331,7 @@ Partial Public Class Form1
 
     Private Sub btnStatA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStatA.Click
 
-        If txtStat00.Text <> "" And txtStatA.Text <> "" Then
+        If IsNumeric(txtStat00.Text) And IsNumeric(txtStatA.Text) Then
 
             lblStatOut.Text = CStr(CDbl(txtStat00.Text) * CDbl(txtStatA.Text))
 
@@ -344,14 +353,14 @@ Partial Public Class Form1
 
         If chkGame100.Checked = True Then
 
-            ' Rnd is in [0,1), so the product is in [0,101). CInt rounds to the nearest whole
-            ' number, so the result runs 0 to 101. For example, 100.7 becomes 101.
-            hidden100 = Rnd() * 101
+            ' Rnd is in [0,1), so the number runs 1 to 100, all of which the scroll bar reaches;
+            ' 0 counts as no draw.
+            hidden100 = Int(Rnd() * 100) + 1
             hidden = CInt(hidden100)
 
         Else
 
-            hidden1000 = Rnd() * 1001
+            hidden1000 = Int(Rnd() * 1000) + 1
             hidden = CInt(hidden1000)
 
         End If
@@ -359,14 +368,16 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handles a click on the game tab, so each click redraws 0..101 and replaces the current
-    ''' hidden number.
+    ''' This handles a click on the game tab. It draws 1..100 only while no number is drawn in the
+    ''' 0-100 mode, so a running game keeps its hidden number.
     ''' </summary>
     Private Sub TabPage4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabGame.Click
 
         Dim hidden100 As Single
-        hidden100 = Rnd() * 101
-        hidden = CInt(hidden100)
+        If hidden = Nothing And chkGame100.Checked = True Then
+            hidden100 = Int(Rnd() * 100) + 1
+            hidden = CInt(hidden100)
+        End If
 
     End Sub
 
@@ -406,10 +417,10 @@ Partial Public Class Form1
     Private Sub txtGameHidden_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGameHidden.TextChanged
 
 
-        If txtGameHidden.Text <> "" Then
+        If IsNumeric(txtGameHidden.Text) AndAlso CDbl(txtGameHidden.Text) >= HScrollBar1.Minimum AndAlso CDbl(txtGameHidden.Text) <= HScrollBar1.Maximum Then
 
-            ' Setting Value outside Minimum..Maximum throws ArgumentOutOfRangeException, and
-            ' non-numeric text throws in CDbl.
+            ' Setting Value outside Minimum..Maximum throws ArgumentOutOfRangeException, so only
+            ' a number in that range moves the scroll bar.
             HScrollBar1.Value = CDbl(txtGameHidden.Text)
 
         End If
@@ -444,7 +455,7 @@ Partial Public Class Form1
         KFac = 1
         KNFac = 1
 
-        If txtStatN.Text <> "" And txtStatK.Text <> "" Then
+        If IsNumeric(txtStatN.Text) And IsNumeric(txtStatK.Text) Then
 
             statK = CDbl(txtStatK.Text)
             statN = CDbl(txtStatN.Text)
@@ -462,8 +473,10 @@ Partial Public Class Form1
                 KNFac = KNFac * i
             Next
 
-            ' This is n!/(k!(n-k)!). For example, n=5 and k=2 give 120/(2·6)=10.
+            ' This is n!/(k!(n-k)!). For example, n=5 and k=2 give 120/(2·6)=10. With k above n
+            ' there is no way to choose, so 0.
             options = NFac / (KFac * KNFac)
+            If statK > statN Then options = 0
 
             lblStatOutBino.Text = CStr(options)
 
@@ -481,8 +494,8 @@ Partial Public Class Form1
         NFac = 1
         KFac = 1
         KNFac = 1
-        If txtStatP.Text <> "" And txtStatBerN.Text <> "" _
-        And txtStatBerK.Text <> "" Then
+        If IsNumeric(txtStatP.Text) And IsNumeric(txtStatBerN.Text) _
+        And IsNumeric(txtStatBerK.Text) Then
 
             berP = CDbl(txtStatP.Text)
             berN = CDbl(txtStatBerN.Text)
@@ -504,6 +517,7 @@ Partial Public Class Form1
             Next
 
             options = NFac / (KFac * KNFac)
+            If berK > berN Then options = 0
 
             ' For example, n=3, k=1 and p=0.5 give 3·0.5·0.25=0.375.
             berPOut = options * (berP ^ berK * berP1 ^ (berN - berK))
@@ -543,7 +557,7 @@ Partial Public Class Form1
 
         ' The calculation reruns on every keystroke and needs both fields. For example, r=2 and
         ' α=90 give sector π·90·4/360=3.142 and arc π·2·90/180=3.142.
-        If txtCirAngle.Text <> "" And txtCirRad.Text <> "" Then
+        If IsNumeric(txtCirAngle.Text) And IsNumeric(txtCirRad.Text) Then
 
 
             alpha = CDbl(txtCirAngle.Text)
@@ -560,7 +574,7 @@ Partial Public Class Form1
 
     Private Sub txtCirRad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCirRad.TextChanged
 
-        If txtCirAngle.Text <> "" And txtCirRad.Text <> "" Then
+        If IsNumeric(txtCirAngle.Text) And IsNumeric(txtCirRad.Text) Then
 
             alpha = CDbl(txtCirAngle.Text)
             radSmall = CDbl(txtCirRad.Text)
@@ -572,7 +586,7 @@ Partial Public Class Form1
 
             'RING
 
-            If txtCirRad1.Text <> "" AndAlso CDbl(txtCirRad1.Text) >= CDbl(txtCirRad.Text) Then
+            If IsNumeric(txtCirRad1.Text) AndAlso CDbl(txtCirRad1.Text) >= CDbl(txtCirRad.Text) Then
 
                 lblCirOutRing.ForeColor = System.Drawing.Color.Black
 
@@ -593,19 +607,21 @@ Partial Public Class Form1
 
     Private Sub txtCirRad1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCirRad1.TextChanged
 
-        If txtCirRad.Text <> "" And txtCirRad1.Text <> "" Then
+        If IsNumeric(txtCirRad.Text) And IsNumeric(txtCirRad1.Text) Then
 
             If CDbl(txtCirRad1.Text) >= CDbl(txtCirRad.Text) Then
 
-                ' The angle must already hold a number, since CDbl on empty text throws.
-                alpha = CDbl(txtCirAngle.Text)
                 radSmall = CDbl(txtCirRad.Text)
                 radBig = CDbl(txtCirRad1.Text)
 
-                lblCirOutAngle.Text = CStr(alpha)
+                ' The sector and arc need the angle too; the ring is shown without it.
+                If IsNumeric(txtCirAngle.Text) Then
+                    alpha = CDbl(txtCirAngle.Text)
+                    lblCirOutAngle.Text = CStr(alpha)
 
-                lblCirOutSector.Text = CStr(System.Math.Round(pi * alpha * radSmall ^ 2 / 360, 3))
-                lblCirOutArc.Text = CStr(System.Math.Round((pi * radSmall * alpha) / 180, 3))
+                    lblCirOutSector.Text = CStr(System.Math.Round(pi * alpha * radSmall ^ 2 / 360, 3))
+                    lblCirOutArc.Text = CStr(System.Math.Round((pi * radSmall * alpha) / 180, 3))
+                End If
 
                 lblCirOutRing.ForeColor = System.Drawing.Color.Black
                 lblCirOutRing.Text = CStr(System.Math.Round(pi * (radBig ^ 2 - radSmall ^ 2), 3))
@@ -623,7 +639,7 @@ Partial Public Class Form1
 
     Private Sub txtVar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtVar.TextChanged
 
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
 
             lblCirError.ForeColor = System.Drawing.Color.Red
             lblCirError.Text = "אנא בדוק את הנתונים" & vbNewLine & "הערכים לא חוקיים"
@@ -689,7 +705,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub radRadius_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radRadius.CheckedChanged
 
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
 
             lblCirError.ForeColor = System.Drawing.Color.Red
             lblCirError.Text = "אנא בדוק את הנתונים" & vbNewLine & "הערכים לא חוקיים"

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' reads the same text box as its own quantity.
     ''' </summary>
     Private Sub radDia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radDia.CheckedChanged 'Diameter Definition
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
             lblCirError.ForeColor = Color.Red
             lblCirError.Text = "אנא בדוק את הנתונים" & vbCrLf & "הערכים לא חוקיים"
             Exit Sub
@@ -32,7 +32,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub radArea_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radArea.CheckedChanged 'Area definition
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
             lblCirError.ForeColor = Color.Red
             lblCirError.Text = "אנא בדוק את הנתונים" & vbCrLf & "הערכים לא חוקיים"
             Exit Sub
@@ -53,7 +53,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub radCir_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radCir.CheckedChanged 'Circumference definition
-        If txtVar.Text = "" Then
+        If IsNumeric(txtVar.Text) = False Then
             lblCirError.ForeColor = Color.Red
             lblCirError.Text = "אנא בדוק את הנתונים" & vbCrLf & "הערכים לא חוקיים"
             Exit Sub
@@ -77,6 +77,10 @@ Partial Public Class Form1
 
 #Region "Calculation Option Buttons"
     Private Sub btnQuadCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If IsNumeric(txtA2.Text) = False Or IsNumeric(txtB2.Text) = False Or IsNumeric(txtC2.Text) = False Then
+            MsgBox("הערך לא חוקי")
+            Exit Sub
+        End If
         a = txtA2.Text
         b = txtB2.Text
         c = txtC2.Text
@@ -159,11 +163,19 @@ Partial Public Class Form1
         If m = 3 Then
             For i = 1 To m
                 For j = 1 To m
-                    arrKoef(i, j) = InputBox("הכנס את מקדם המשתנה ה-" & j & vbCrLf & "במשוואה ה-" & i)
+                    tmpNum = InputBox("הכנס את מקדם המשתנה ה-" & j & vbCrLf & "במשוואה ה-" & i)
+                    Do Until IsNumeric(tmpNum) = True
+                        tmpNum = InputBox("הכנס שוב את מקדם המשתנה ה-" & j & vbCrLf & "במשוואה ה-" & i)
+                    Loop
+                    arrKoef(i, j) = tmpNum
                 Next
-                arrSol(i) = InputBox("הכנס את התשובה של המשוואה ה-" & i)
+                tmpNum = InputBox("הכנס את התשובה של המשוואה ה-" & i)
+                Do Until IsNumeric(tmpNum) = True
+                    tmpNum = InputBox("הכנס שוב את התשובה של המשוואה ה-" & i)
+                Loop
+                arrSol(i) = tmpNum
             Next
-            ' Sarrus' rule, with the solution column in place of column 1. Rows 152 and 154
+            ' Sarrus' rule, with the solution column in place of column 1. The next two rows
             ' replace columns 2 and 3 the same way.
             arrNum(1) = (arrSol(1) * arrKoef(2, 2) * arrKoef(3, 3) + arrKoef(1, 2) * arrKoef(2, 3) * arrSol(3) + arrKoef(1, 3) * arrSol(2) * arrKoef(3, 2)) _
                          - (arrKoef(1, 3) * arrKoef(2, 2) * arrSol(3) + arrKoef(1, 2) * arrSol(2) * arrKoef(3, 3) + arrSol(1) * arrKoef(2, 3) * arrKoef(3, 2))
@@ -281,6 +293,12 @@ Partial Public Class Form1
         If Not txtTriBeta.Text = "" Then
             triCount += 1
         End If
+        For Each box In {txtTriA, txtTriB, txtTriC, txtTriAlpha, txtTriBeta}
+            If box.Text <> "" And IsNumeric(box.Text) = False Then
+                MsgBox("אנא הכנס ערכים חוקיים")
+                Exit Sub
+            End If
+        Next
         'logic
         If txtTriAlpha.Text <> "" And txtTriBeta.Text <> "" Then
             counter = 0

@@ -220,13 +220,14 @@ Partial Public Class Form1
         For i = 0 To 100
             NesMatrix(i) = 0
         Next
-        If txtNesA1N.Text = "" Then MsgBox("אנא הכנס את מיקומו של המספר הראשון הנתון") Else NesA1N = CDbl(txtNesA1N.Text)
-        If txtNesA1.Text = "" Then MsgBox("אנא הכנס את ערכו של המספר הראשון הנתון") Else NesA1 = CDbl(txtNesA1.Text)
-        ' Empty coefficients become 0 and are written back to the box, so the user sees the value
-        ' that was used.
-        If txtNesN2.Text = "" Then txtNesN2.Text = 0
-        If txtNesN.Text = "" Then txtNesN.Text = 0
-        If txtNesX.Text = "" Then txtNesX.Text = 0
+        If IsNumeric(txtNesA1N.Text) = False Then MsgBox("אנא הכנס את מיקומו של המספר הראשון הנתון") Else NesA1N = CDbl(txtNesA1N.Text)
+        If IsNumeric(txtNesA1.Text) = False Then MsgBox("אנא הכנס את ערכו של המספר הראשון הנתון") Else NesA1 = CDbl(txtNesA1.Text)
+        If IsNumeric(txtNesA1N.Text) = False Or IsNumeric(txtNesA1.Text) = False Then Exit Sub
+        ' Empty or non-numeric coefficients become 0 and are written back to the box, so the user
+        ' sees the value that was used.
+        If IsNumeric(txtNesN2.Text) = False Then txtNesN2.Text = 0
+        If IsNumeric(txtNesN.Text) = False Then txtNesN.Text = 0
+        If IsNumeric(txtNesX.Text) = False Then txtNesX.Text = 0
         NesN2 = CDbl(txtNesN2.Text)
         NesN = CDbl(txtNesN.Text)
         NesX = CDbl(txtNesX.Text)

@@ -59,6 +59,7 @@ Public Class MathFormTests
     <Fact>
     Public Sub QuadraticRejectsAnEmptyFieldOrAZeroA()
         Assert.Equal({"הערך לא חוקי"}, Quadratic("1", "", "2"))
+        Assert.Equal({"הערך לא חוקי"}, Quadratic("1", "x", "2"))
         Assert.Equal({"הערך לא חוקי"}, Quadratic("0", "1", "2"))
         Assert.Equal("", form.lblX1.Text)
     End Sub
@@ -78,7 +79,8 @@ Public Class MathFormTests
     <Fact>
     Public Sub LinearEquationsThreeByThree()
         form.radMat3.Checked = True
-        Dialogs(Sub() Click(form.btnMatClac), "1", "1", "1", "6", "1", "-1", "1", "2", "1", "1", "-1", "0")
+        Dim prompts = Dialogs(Sub() Click(form.btnMatClac), "1", "1", "1", "6", "1", "x", "-1", "1", "2", "1", "1", "-1", "0")
+        Assert.StartsWith("הכנס שוב את מקדם המשתנה ה-2", prompts(6))
         Assert.Equal({"x= 1", "y= 2", "z= 3"}, Texts(form.lblMatOut1, form.lblMatOut2, form.lblMatOut3))
         Assert.Equal("1x + 1y + -1z = 0", form.lblMatEq3.Text)
     End Sub
@@ -95,6 +97,7 @@ Public Class MathFormTests
     <InlineData(1, 1, "3", "2", "5", "48", "93")>
     <InlineData(1, 2, "3", "2", "5", "48", "93")>
     <InlineData(1, 3, "3", "2", "5", "48", "93")>
+    <InlineData(1, 1, "3", "-2", "4", "-24", "-15")>
     <InlineData(2, 0, "4", "0.5", "3", "1", "8")>
     <InlineData(2, 1, "4", "0.5", "3", "1", "8")>
     <InlineData(2, 3, "4", "0.5", "3", "1", "8")>
@@ -123,6 +126,9 @@ Public Class MathFormTests
         Assert.Equal({"אנא בחר את סוג הסדרה"}, Dialogs(Sub() Click(form.btnCalcProg)))
         form.radEndless.Checked = True
         Assert.Equal({"צריך להתקיים:-1 < q < 1"}, Dialogs(Sub() Click(form.btnCalcProg)))
+        form.radGeo.Checked = True
+        form.txtN.Text = "x"
+        Assert.Equal({"אנא הכנס ערכים חוקיים"}, Dialogs(Sub() Click(form.btnCalcProg)))
     End Sub
 
     <Fact>
@@ -146,6 +152,9 @@ Public Class MathFormTests
         Assert.Equal("", String.Concat(Texts(form.txtNesA1N, form.txtNesA1, form.txtNesN2, form.txtNesOut)))
         Assert.Equal({"אנא הכנס את מיקומו של המספר הראשון הנתון", "אנא הכנס את ערכו של המספר הראשון הנתון"},
                      Dialogs(Sub() Click(form.btnNesCalc)).Take(2))
+        form.txtNesA1N.Text = "1"
+        form.txtNesA1.Text = "x"
+        Assert.Equal({"אנא הכנס את ערכו של המספר הראשון הנתון"}, Dialogs(Sub() Click(form.btnNesCalc)))
     End Sub
 
     ''' <summary>
@@ -163,6 +172,9 @@ Public Class MathFormTests
         form.txtVar.Text = value
         Assert.Equal("", form.lblCirError.Text)
         Assert.Equal({"5", "10", "78.54", "31.416"}, Texts(form.lblRad, form.lblDia, form.lblArea, form.lblCir))
+        form.txtVar.Text = "x"
+        choices((choice + 1) Mod 4).Checked = True
+        Assert.Equal("אנא בדוק את הנתונים" & vbCrLf & "הערכים לא חוקיים", form.lblCirError.Text)
 
         Click(form.btnDelCircle)
         Assert.Equal("", String.Concat(Texts(form.txtVar, form.lblRad, form.lblDia, form.lblArea, form.lblCir)))
@@ -176,6 +188,13 @@ Public Class MathFormTests
         Assert.Equal({"90", "3.142", "3.142", "65.973"}, Texts(form.lblCirOutAngle, form.lblCirOutSector, form.lblCirOutArc, form.lblCirOutRing))
         form.txtCirRad1.Text = "3"
         Assert.Equal("15.708", form.lblCirOutRing.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RingWithoutAnAngle()
+        form.txtCirRad.Text = "2"
+        form.txtCirRad1.Text = "3"
+        Assert.Equal({"", "15.708"}, Texts(form.lblCirOutSector, form.lblCirOutRing))
     End Sub
 
     <Fact>
@@ -242,6 +261,8 @@ Public Class MathFormTests
         Next
         form.txtStatB.Text = ""
         Assert.Equal({"אנא בדוק את הנתונים" & vbNewLine & "הערכים לא חוקיים"}, Dialogs(Sub() Click(form.btnStatB)))
+        form.txtStatB.Text = "x"
+        Assert.Equal({"אנא בדוק את הנתונים" & vbNewLine & "הערכים לא חוקיים"}, Dialogs(Sub() Click(form.btnStatB)))
     End Sub
 
     <Fact>
@@ -250,7 +271,7 @@ Public Class MathFormTests
         form.txtStatK.Text = "2"
         Click(form.btnStatCalc)
         Assert.Equal("10", form.lblStatOutBino.Text)
-        form.txtStatK.Text = ""
+        form.txtStatK.Text = "x"
         Assert.Equal({"n, k אנא הכנס ערכים עבור "}, Dialogs(Sub() Click(form.btnStatCalc)))
     End Sub
 
@@ -262,7 +283,7 @@ Public Class MathFormTests
         Click(form.btnStatBerCalc)
         Assert.Equal("3", form.lblStatStrOutN.Text)
         Assert.Equal("(1) = 3*0.5^1*0.5^2" & vbNewLine & " = 0.375", form.lblStatOutP.Text)
-        form.txtStatP.Text = ""
+        form.txtStatP.Text = "x"
         Assert.Equal({" P , n , k אנא הכנס ערכים עבור "}, Dialogs(Sub() Click(form.btnStatBerCalc)))
     End Sub
 
@@ -299,6 +320,9 @@ Public Class MathFormTests
         form.txtTriB.Text = ""
         form.txtTriBeta.Text = "60"
         Assert.Equal({"ניצב אחד או היתר צריך להיות נתון"}, Dialogs(Sub() Click(form.btnTriCalc)))
+        form.txtTriAlpha.Text = ""
+        form.txtTriA.Text = "x"
+        Assert.Equal({"אנא הכנס ערכים חוקיים"}, Dialogs(Sub() Click(form.btnTriCalc)))
     End Sub
 
     <Fact>
@@ -307,10 +331,12 @@ Public Class MathFormTests
         ' Rnd repeats its sequence after Rnd(-1) and the same Randomize seed
         Rnd(-1)
         Randomize(7)
-        Dim hidden As Integer = CInt(CSng(Rnd() * 101))
+        Dim hidden As Integer = CInt(Int(Rnd() * 100) + 1)
         Rnd(-1)
         Randomize(7)
         Click(form.btnGameGen)
+        ' a click on the tab's empty area keeps the number drawn
+        Click(form.tabGame)
         For Each guess In {(hidden - 1, "המספר קטן מידי"), (hidden + 1, "המספר גדול מידי"), (hidden, "זה המספר הנכון")}
             form.txtGameHidden.Text = CStr(guess.Item1)
             Assert.Equal(guess.Item1, form.HScrollBar1.Value)
@@ -319,6 +345,9 @@ Public Class MathFormTests
         Next
         form.chkGame1000.Checked = True
         Assert.Equal(1009, form.HScrollBar1.Maximum)
+        ' a guess that is not a number, or beyond the scroll bar, leaves it where it is
+        form.txtGameHidden.Text = "x"
+        form.txtGameHidden.Text = "2000"
         form.HScrollBar1.Value = 0
         Assert.Equal({"0 הוא ערך לא חוקי"}, Dialogs(Sub() Click(form.Button2)))
     End Sub

@@ -724,7 +724,8 @@ namespace Math3D
                 Vector3 x1 = new Vector3(sPt);
                 Vector3 x2 = new Vector3(intersPt);
                 v = x2 - x1;
-                al.Add(v.Length, null);
+                // Faces hit at the same distance, such as at a cube's corner, share one key.
+                al[v.Length] = null;
             }
 
             if (al.Count == 0)

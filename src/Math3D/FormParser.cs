@@ -1,6 +1,7 @@
 using System;
 using System.Collections;
 using System.Globalization;
+using System.Reflection;
 using System.Text.RegularExpressions;
 
 namespace Math3D {
@@ -79,17 +80,18 @@ namespace Math3D {
 
 			// Check for functions e.g. sqrt(24)
 			Regex funcPattern = new Regex(@"([a-z]*)\(([^\(\)]+)\)(\^|!?)", RegexOptions.IgnoreCase);
-			// Solves the innermost parentheses first, then searches again. A trailing '^' or '!'
-			// makes the result wrap in braces so it is not matched again.
+			// Solves the innermost parentheses first, applies the function named before them, then
+			// searches again. A trailing '^' or '!' makes the result wrap in braces so it is not
+			// matched again.
 			m = funcPattern.Match(formula);
 			while(m.Success) {
 				if(m.Groups[3].Value.Length > 0) {
-					formula =  formula.Replace(m.Value, "{" + m.Groups[1].Value +
-									SolveFormula(m.Groups[2].Value) + "}" + m.Groups[3].Value);
+					formula =  formula.Replace(m.Value, "{" + SolveFunction(m.Groups[1].Value,
+									SolveFormula(m.Groups[2].Value)) + "}" + m.Groups[3].Value);
 				}
 				else {
-					formula =  formula.Replace( m.Value, m.Groups[1].Value +
-								SolveFormula( m.Groups[2].Value ) );
+					formula =  formula.Replace( m.Value, SolveFunction(m.Groups[1].Value,
+								SolveFormula( m.Groups[2].Value ) ) );
 				}
 				
 				m = funcPattern.Match(formula);
@@ -133,18 +135,33 @@ namespace Math3D {
 			m = funcPattern.Match(condition);
 			while(m.Success) {
 				if(m.Groups[3].Value.Length > 0) {
-					condition =  condition.Replace(m.Value, "{" + m.Groups[1].Value +
-						SolveCondition(m.Groups[2].Value, objects) + "}" + m.Groups[3].Value);
+					condition =  condition.Replace(m.Value, "{" + SolveFunction(m.Groups[1].Value,
+						SolveCondition(m.Groups[2].Value, objects)) + "}" + m.Groups[3].Value);
 				}
 				else {
-					condition =  condition.Replace( m.Value, m.Groups[1].Value +
-								SolveCondition( m.Groups[2].Value, objects ) );
+					condition =  condition.Replace( m.Value, SolveFunction(m.Groups[1].Value,
+								SolveCondition( m.Groups[2].Value, objects ) ) );
 				}
 				m = funcPattern.Match(condition);
 			}
 			// The reduced string must read as "True" or "False" (any case); anything else throws
 			// FormatException.
 			return Convert.ToBoolean(SolveCondition(condition, objects));
+		}
+
+		/// <summary>
+		/// Applies the System.Math function of that name, e.g. sqrt, to the solved value. With no
+		/// name, or a name that is no such function, the name stays in front of the value.
+		/// </summary>
+		private string SolveFunction( string name, string value )
+		{
+			MethodInfo function = typeof(Math).GetMethod(name, BindingFlags.Public | BindingFlags.Static | BindingFlags.IgnoreCase,
+				null, new Type[] { typeof(double) }, null);
+			if (function == null)
+				return name + value;
+			double d = Convert.ToDouble(function.Invoke(null, new object[] {
+				Convert.ToDouble(SolveFormula(value), CultureInfo.InvariantCulture) }));
+			return d.ToString(CultureInfo.InvariantCulture);
 		}
 
 		/// <summary>
@@ -209,8 +226,9 @@ namespace Math3D {
 		/// </summary>
 		private string SolveCondition( string condition, ArrayList objects ) 
 		{
-			// Then search for <exp> op <exp>
-			Regex condExp = new Regex(@"([^<>\!\=\|&]*|true|false)([<>\!\=\|&]{1,2})([^<>\!\=\|&]*|true|false)", RegexOptions.IgnoreCase);
+			// Then search for <exp> op <exp>. The right side runs on to the next && or ||, so an
+			// and/or takes the whole comparison after it.
+			Regex condExp = new Regex(@"([^<>\!\=\|&]*|true|false)([<>\!\=\|&]{1,2})([^\|&]*|true|false)", RegexOptions.IgnoreCase);
 			Match m = condExp.Match(condition);
 			while (m.Success) {
 				switch (m.Groups[2].Value) {
@@ -255,10 +273,10 @@ namespace Math3D {
 						break;
 					}
 
-					// Compares the solved strings as text, not as numbers, so "2" and "2.0" are
-					// not equal here.
 					case "==" : {
-						bool b = Convert.ToBoolean(ParseFormula(m.Groups[1].Value, objects) == ParseFormula(m.Groups[3].Value, objects));
+						bool b = Convert.ToBoolean(
+							Convert.ToDouble(ParseFormula(m.Groups[1].Value, objects), CultureInfo.InvariantCulture) ==
+							Convert.ToDouble(ParseFormula(m.Groups[3].Value, objects), CultureInfo.InvariantCulture));
 						condition = condition.Replace(m.Value, b.ToString());
 						m = condExp.Match(condition);
 						break;
@@ -289,6 +307,8 @@ namespace Math3D {
 						m = condExp.Match(condition);
 						break;
 					}
+					default :
+						throw new FormatException("Unknown operator " + m.Groups[2].Value);
 				}
 			}
 			return condition;

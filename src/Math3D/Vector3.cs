@@ -110,7 +110,7 @@ namespace Math3D
         }
         public override bool Equals(object obj)
         {
-            if (obj.GetType() != typeof(Vector3)) return false;
+            if (!(obj is Vector3)) return false;
             Vector3 o = (Vector3)obj;
             return o == this;
         }
@@ -135,13 +135,14 @@ namespace Math3D
         public string ToString(string format) { return "(" + X.ToString(format) + "," + Y.ToString(format) + "," + Z.ToString(format) + ")"; }
 
         /// <summary>
-        /// Radians from 0 to π. A zero vector on either side gives π/2.
+        /// Radians from 0 to π. A zero vector on either side gives π/2. The dot product is kept
+        /// within -1..1, since rounding can push it just past for parallel vectors.
         /// </summary>
         public double angle(Vector3 b)
         {
             Vector3 a1 = Normalized;
             Vector3 a2 = b.Normalized;
-            return Math.Acos(a1.dotProduct(a2));
+            return Math.Acos(Math.Max(-1, Math.Min(1, a1.dotProduct(a2))));
         }
 
     }

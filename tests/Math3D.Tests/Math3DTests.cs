@@ -48,6 +48,7 @@ namespace Math3D.Tests
             Near(0.6, 0.8, 0, new Vector3(3, 4, 0).Normalized);
             Near(0, 0, 0, Vector3.Zero().Normalized);
             Assert.Equal(Math.PI / 2, new Vector3(1, 0, 0).angle(new Vector3(0, 2, 0)), 6);
+            Assert.Equal(0, new Vector3(1, 1, 1).angle(new Vector3(2, 2, 2)), 6);
             Assert.Equal(3, a[2]);
 
             Near(5, 7, 9, P(1, 2, 3) + b);
@@ -235,6 +236,8 @@ namespace Math3D.Tests
             Assert.Equal(2, box.GetLength(new Vector3(1, 0, 0)), 4);
             Assert.Equal(4, box.GetLength(new Vector3(0, 0, 1)), 4);
             Assert.Equal(0, box.GetLength(Vector3.Zero()));
+            // a cube's far corner lies on three faces at once
+            Assert.Equal(2 * Math.Sqrt(3), new BoundingBox(0, 0, 0, 2, 2, 2).GetLength(new Vector3(1, 1, 1)), 4);
         }
 
         [Fact]
@@ -265,11 +268,14 @@ namespace Math3D.Tests
             Assert.Equal("5", parser.ParseFormula("$a$+$b$", objects));
             Assert.Equal("20", parser.ParseFormula("4($a$+$b$)", objects));
             Assert.Equal("1.5", parser.ParseFormula("3/2", objects));
+            Assert.Equal("5", parser.ParseFormula("sqrt(16)+1", objects));
 
             Assert.True(parser.ParseCondition("$a$ < $b$", objects));
             Assert.False(parser.ParseCondition("$a$*2 >= 5", objects));
             Assert.True(parser.ParseCondition("3 != 2", objects));
+            Assert.False(parser.ParseCondition("1 < 2 && 3 > 4", objects));
             Assert.Throws<FormatException>(() => parser.ParseCondition("2+2", objects));
+            Assert.Throws<FormatException>(() => parser.ParseCondition("1 = 1", objects));
         }
     }
 }

@@ -112,6 +112,11 @@ namespace 電卓だと思う_
                 mBtn[i].mBtn.Parent = this;
             }
 
+            // Wired before each digit's own handler, so it runs first.
+            foreach (int i in new int[] { 0, 1, 2, 4, 5, 6, 8, 9, 10, 12, 13 })
+            {
+                mBtn[i].mBtn.Click += mBtn_数字click;
+            }
             mBtn[0].mBtn.Click += mBtn_7click;
             mBtn[1].mBtn.Click += mBtn_8click;
             mBtn[2].mBtn.Click += mBtn_9click;
@@ -129,6 +134,19 @@ namespace 電卓だと思う_
             mBtn[14].mBtn.Click += mBtn_足click;
             mBtn[15].mBtn.Click += mBtn_リセットclick;
             mBtn[16].mBtn.Click += mBtn_等click;
+        }
+
+        /// <summary>
+        /// A digit right after "=" starts a new first operand, so the number typed is the number
+        /// shown; the shown result is not extended.
+        /// </summary>
+        public void mBtn_数字click(object sender, EventArgs e)
+        {
+            if (lb.Text.StartsWith("= "))
+            {
+                lb.Text = "";
+                a = 0;
+            }
         }
 
         public void mBtn_7click(object sender, EventArgs e)
@@ -381,7 +399,7 @@ namespace 電卓だと思う_
                 lb.Text += c.ToString();
                 // The result becomes the first operand of the next calculation, and b is zeroed so
                 // the next second operand builds from 0. The display keeps showing "= " and the
-                // result.
+                // result until a digit starts a new number.
                 a = c;
                 b = 0;
                 一回目の入力 = true;

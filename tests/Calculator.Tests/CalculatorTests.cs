@@ -52,6 +52,14 @@ namespace 電卓だと思う_.Tests
         }
 
         [Fact]
+        public void ADigitAfterEqualsStartsANewNumber()
+        {
+            Assert.Equal("= -3", Press("2", "-", "5", "="));
+            Assert.Equal("7", Press("7"));
+            Assert.Equal("= 8", Press("+", "1", "="));
+        }
+
+        [Fact]
         public void ResetClearsNumbersAndOperator()
         {
             Press("5", "×", "3");

@@ -7,12 +7,7 @@ Partial Public Class Form1
 
     Private Sub btnCalcProg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcProg.Click
 
-        For Each box In {txtA1, txtDQ, txtN, txtAN}
-            If box.Text <> "" And IsNumeric(box.Text) = False Then
-                MsgBox("אנא הכנס ערכים חוקיים")
-                Exit Sub
-            End If
-        Next
+        If FilledBoxesAreNumbers(txtA1, txtDQ, txtN, txtAN) = False Then Exit Sub
 
         counter = 0
 

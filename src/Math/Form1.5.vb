@@ -264,6 +264,20 @@ Partial Public Class Form1
         txtTriC.Text = ""
     End Sub
 
+    ''' <summary>
+    ''' Says so and returns False when a filled box holds no number. Empty boxes are left to the
+    ''' caller, which counts them.
+    ''' </summary>
+    Private Function FilledBoxesAreNumbers(ByVal ParamArray boxes() As TextBox) As Boolean
+        For Each box In boxes
+            If box.Text <> "" And IsNumeric(box.Text) = False Then
+                MsgBox("אנא הכנס ערכים חוקיים")
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
     Private Sub btnTriCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTriCalc.Click
         'init
         triCount = 0
@@ -293,12 +307,7 @@ Partial Public Class Form1
         If Not txtTriBeta.Text = "" Then
             triCount += 1
         End If
-        For Each box In {txtTriA, txtTriB, txtTriC, txtTriAlpha, txtTriBeta}
-            If box.Text <> "" And IsNumeric(box.Text) = False Then
-                MsgBox("אנא הכנס ערכים חוקיים")
-                Exit Sub
-            End If
-        Next
+        If FilledBoxesAreNumbers(txtTriA, txtTriB, txtTriC, txtTriAlpha, txtTriBeta) = False Then Exit Sub
         'logic
         If txtTriAlpha.Text <> "" And txtTriBeta.Text <> "" Then
             counter = 0

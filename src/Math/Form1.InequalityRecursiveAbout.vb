@@ -3,7 +3,7 @@ Namespace Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnEqCalc.Click
+    Private Sub btnUnEqCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnEqCalc.Click
         CleanUnEq()
         ' This clears values from an earlier calculation before new input is stored.
         For i = 0 To 10

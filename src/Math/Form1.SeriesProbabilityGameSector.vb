@@ -366,7 +366,7 @@ Partial Public Class Form1
     ''' This handles a click on the game tab. It draws 1..100 only while no number is drawn in the
     ''' 0-100 mode, so a running game keeps its hidden number.
     ''' </summary>
-    Private Sub TabPage4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabGame.Click
+    Private Sub tabGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabGame.Click
 
         Dim hidden100 As Single
         If hidden = Nothing And chkGame100.Checked = True Then

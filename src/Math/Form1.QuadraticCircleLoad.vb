@@ -179,7 +179,7 @@ Partial Public Class Form1
         Randomize()
         ' The circle handler reads pi, so this must run before any circle calculation. Until it
         ' runs, pi is 0.
-        pi = 3.141592653589793
+        pi = System.Math.PI
         hidden = 0
         lblA.Text = "a " & Chr(135) & "0"
         ' Only the month is checked, so the program closes on load from July to December and runs

@@ -343,20 +343,15 @@ Partial Public Class Form1
 
     Private Sub btnGameGen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGameGen.Click
 
-        Dim hidden100 As Single
-        Dim hidden1000 As Single
-
         If chkGame100.Checked = True Then
 
             ' Rnd is in [0,1), so the number runs 1 to 100, all of which the scroll bar reaches;
             ' 0 counts as no draw.
-            hidden100 = Int(Rnd() * 100) + 1
-            hidden = CInt(hidden100)
+            hidden = Int(Rnd() * 100) + 1
 
         Else
 
-            hidden1000 = Int(Rnd() * 1000) + 1
-            hidden = CInt(hidden1000)
+            hidden = Int(Rnd() * 1000) + 1
 
         End If
 
@@ -368,10 +363,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub tabGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabGame.Click
 
-        Dim hidden100 As Single
         If hidden = Nothing And chkGame100.Checked = True Then
-            hidden100 = Int(Rnd() * 100) + 1
-            hidden = CInt(hidden100)
+            hidden = Int(Rnd() * 100) + 1
         End If
 
     End Sub

@@ -12,7 +12,7 @@ Public Module FormDriver
 
     Public Function NewMathForm() As Math.Form1
         Dim form As New Math.Form1()
-        GetType(Math.Form1).GetField("pi", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, 3.141592653589793)
+        GetType(Math.Form1).GetField("pi", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, System.Math.PI)
         Return form
     End Function
 

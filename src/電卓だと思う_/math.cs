@@ -72,8 +72,7 @@ namespace 電卓だと思う_
         Label lb = new Label();
 
         /// <summary>
-        /// Seventeen slots, one per keypad button; the parenting loop and the click wiring below
-        /// both assume indices 0 to 16.
+        /// Seventeen slots, one per keypad button; the click wiring below assumes indices 0 to 16.
         /// </summary>
         Btn[] mBtn = new Btn[16+1];
 
@@ -105,9 +104,7 @@ namespace 電卓だと思う_
             mBtn[16] = new Btn("=", 300, 500, 100, 100);
 
             lb.Parent = this;
-            // The bound 17 must match the array length, or buttons are left without a parent and
-            // never appear.
-            for (int i=0; i<17; i++)
+            for (int i=0; i<mBtn.Length; i++)
             {
                 mBtn[i].mBtn.Parent = this;
             }

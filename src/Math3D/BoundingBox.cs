@@ -253,9 +253,9 @@ namespace Math3D
             for (int i = 0; i < 8; i++)
             {
                 Math3D.Vector4 pt;
-                pt.X = (double)pts[i].X;
-                pt.Y = (double)pts[i].Y;
-                pt.Z = (double)pts[i].Z;
+                pt.X = pts[i].X;
+                pt.Y = pts[i].Y;
+                pt.Z = pts[i].Z;
                 pt.W = 1;
                 pt = mat.Multiply(pt);
                 pts[i].X = (float)pt.X;

@@ -22,8 +22,8 @@ namespace Math3D {
 		/// to determine the vector between them </summary>
 		public static Vector3 operator - (Point3d point1, Point3d point2) 
 		{
-			return new Vector3((double) (point1.X - point2.X), (double) (point1.Y - point2.Y),
-				(double) (point1.Z - point2.Z));
+			return new Vector3(point1.X - point2.X, point1.Y - point2.Y,
+				point1.Z - point2.Z);
 		}
 
 		/// <summary> Returns an invalid point object </summary>

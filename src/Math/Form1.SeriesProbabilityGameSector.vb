@@ -121,9 +121,7 @@ Partial Public Class Form1
                         a1 = CDbl(txtA1.Text)
                         n = CDbl(txtN.Text)
                         ' This is the (n-1)th root of AN/a1. For example, 48/3=16 and 16^(1/4)=2.
-                        ' A negative AN/a1 has a real root only for an odd root order, for
-                        ' example -24/3=-8 and -(8^(1/3))=-2; for an even one it gives NaN.
-                        If AN / a1 < 0 And (n - 1) Mod 2 = 1 Then q = -((-AN / a1) ^ (1 / (n - 1))) Else q = (AN / a1) ^ (1 / (n - 1))
+                        q = RealRoot(AN / a1, n - 1)
 
                     End If
 
@@ -183,7 +181,7 @@ Partial Public Class Form1
                             AN = CDbl(txtAN.Text)
                             a1 = CDbl(txtA1.Text)
                             n = CDbl(txtN.Text)
-                            If AN / a1 < 0 And (n - 1) Mod 2 = 1 Then q = -((-AN / a1) ^ (1 / (n - 1))) Else q = (AN / a1) ^ (1 / (n - 1))
+                            q = RealRoot(AN / a1, n - 1)
 
                         End If
 
@@ -255,6 +253,15 @@ Partial Public Class Form1
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' The real root of that order. A negative x has one only for an odd order, for example
+    ''' -24/3=-8 gives -(8^(1/3))=-2; for an even order the result is NaN.
+    ''' </summary>
+    Private Function RealRoot(ByVal x As Double, ByVal order As Double) As Double
+        If x < 0 And order Mod 2 = 1 Then Return -((-x) ^ (1 / order))
+        Return x ^ (1 / order)
+    End Function
 
     ''' <summary>
     ''' This clears inputs and outputs only; the radio choices and the stored values stay as they
